@@ -120,7 +120,8 @@ Module SpellEditor
         Header.AvailableSpells = TempSpellsA
         Header.SpellsNotCharging = TempSpellsNC
         Header.AvailableHuts = TempHuts
-        Header.Name = frmMain.txtLevelName.Text.PadRight(32, Chr(0)).Substring(0, 32)
+        'The Name box shows the Name up to its first NUL, so an unchanged Name keeps what follows
+        If frmMain.txtLevelName.Text <> Header.Name.Split(Chr(0))(0) Then Header.Name = frmMain.txtLevelName.Text.PadRight(32, Chr(0))
         Header.NumberofPlayers = CByte(frmMain.cmbNumberofPlayers.Text)
         Header.RedScript = CByte(frmMain.txtRedAI.Text)
         Header.YellowScript = CByte(frmMain.txtYellowAI.Text)
