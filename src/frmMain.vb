@@ -1,9 +1,9 @@
 Public Class frmMain
     'This is the Main Form
 
-    Private GeneralSize As System.Drawing.Size = New System.Drawing.Size(284, 305)
-    Private SpellsHutsSize As System.Drawing.Size = New System.Drawing.Size(284, 455)
-    Private StyleSize As System.Drawing.Size = New System.Drawing.Size(284, 305)
+    Private GeneralSize As System.Drawing.Size = New System.Drawing.Size(330, 327)
+    Private SpellsHutsSize As System.Drawing.Size = New System.Drawing.Size(330, 455)
+    Private StyleSize As System.Drawing.Size = New System.Drawing.Size(330, 327)
 
     ''' <summary>
     ''' Runs once at startup. It resets the editor to an empty header, then opens the file named by

@@ -76,7 +76,6 @@ Public Class EditorTests
 
         Assert.EndsWith("""Untitled Header""", Form.Text)
         Assert.Equal(0, Form.tbcTabs.SelectedIndex)
-        Assert.Equal(New Size(278, 280), Form.ClientSize)
         Assert.Null(SpellEditor.Header.Filename)
         Assert.Equal(New String(Chr(0), 32), SpellEditor.Header.Name)
         Assert.Equal("4", Form.cmbNumberofPlayers.Text)
@@ -305,13 +304,16 @@ Public Class EditorTests
     <Fact>
     Public Sub SwitchingTabsResizesTheWindowToFitTheTab()
         Dim Form As frmMain = Start()
+        Dim Fits = Function(Page As TabPage) Page.Controls.Cast(Of Control)().All( _
+            Function(C) C.Right <= Page.ClientSize.Width And C.Bottom <= Page.ClientSize.Height)
 
+        Assert.True(Fits(Form.tabGeneral))
         Form.tbcTabs.SelectedIndex = 1
-        Assert.True(Form.ClientSize.Height > 280)
-        Assert.InRange(Form.grpSpells.Bottom, 0, Form.tabSpellsHuts.ClientSize.Height)
-        Assert.InRange(Form.grpPreset.Bottom, 0, Form.tabSpellsHuts.ClientSize.Height)
+        Assert.True(Fits(Form.tabSpellsHuts))
+        Dim Tall As Integer = Form.Height
         Form.tbcTabs.SelectedIndex = 2
-        Assert.Equal(New Size(278, 280), Form.ClientSize)
+        Assert.True(Fits(Form.tabStyle))
+        Assert.True(Form.Height < Tall)
     End Sub
 
     <Fact>
