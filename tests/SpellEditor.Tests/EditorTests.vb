@@ -336,4 +336,12 @@ Public Class EditorTests
         Assert.Equal(Global.Spell_Editor.My.MyProject.Application.Info.Title, Title)
         Assert.False(About.Visible)
     End Sub
+
+    <Fact>
+    Public Sub HelpFindsACompiledHelpFileInTheProgramsFolder()
+        Dim Name As String = Global.Spell_Editor.My.MyProject.Application.Info.DirectoryPath & "\help.chm"
+
+        Assert.True(Global.Spell_Editor.My.MyProject.Computer.FileSystem.FileExists(Name))
+        Assert.Equal("ITSF", System.Text.Encoding.ASCII.GetString(File.ReadAllBytes(Name), 0, 4))
+    End Sub
 End Class
