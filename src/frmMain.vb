@@ -1,6 +1,7 @@
 Public Class frmMain
     'This is the Main Form
 
+    'Window Sizes for each Tab, room for controls that the runtime's font scales up (7x14 px under Mono against the designed 6x13)
     Private GeneralSize As System.Drawing.Size = New System.Drawing.Size(330, 327)
     Private SpellsHutsSize As System.Drawing.Size = New System.Drawing.Size(330, 455)
     Private StyleSize As System.Drawing.Size = New System.Drawing.Size(330, 327)
