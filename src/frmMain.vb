@@ -109,10 +109,10 @@ Public Class frmMain
 
     'Ensures that the Cat. AI Textbox Values are Valid
     Private Sub txtRedAI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtRedAI.TextChanged
-        ' An empty box is replaced with "0" so that CInt below always has digits to convert.
+        ' An empty box is replaced with "0". Val below reads the digits up to the first other character, so "?" gives 0.
         If txtRedAI.Text = "" Then txtRedAI.Text = 0
 
-        Dim Value As Integer = CInt(txtRedAI.Text)
+        Dim Value As Integer = Val(txtRedAI.Text)
 
         If Value < 0 Then Value = 0
         If Value > 255 Then Value = 255
@@ -124,7 +124,7 @@ Public Class frmMain
     Private Sub txtYellowAI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtYellowAI.TextChanged
         If txtYellowAI.Text = "" Then txtYellowAI.Text = 0
 
-        Dim Value As Integer = CInt(txtYellowAI.Text)
+        Dim Value As Integer = Val(txtYellowAI.Text)
 
         If Value < 0 Then Value = 0
         If Value > 255 Then Value = 255
@@ -136,7 +136,7 @@ Public Class frmMain
     Private Sub txtgreenAI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGreenAI.TextChanged
         If txtGreenAI.Text = "" Then txtGreenAI.Text = 0
 
-        Dim Value As Integer = CInt(txtGreenAI.Text)
+        Dim Value As Integer = Val(txtGreenAI.Text)
 
         If Value < 0 Then Value = 0
         If Value > 255 Then Value = 255
@@ -347,6 +347,7 @@ Public Class frmMain
         SpellEditor.TempHuts = New SpellEditor.Buildings
         'Set Default Values for Combo boxes and Textboxes
         cmbNumberofPlayers.Text = "4"
+        cmbSpells.Text = "Available Spells"
         cmbLandscape.Text = "Landscape: 0"
         cmbObjectBank.Text = "Bank: 0"
         txtRedAI.Text = 0

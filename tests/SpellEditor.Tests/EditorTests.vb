@@ -258,17 +258,20 @@ Public Class EditorTests
     Public Sub AIScriptBoxesTakeDigitsOnlyAndClampTo255()
         Dim Form As frmMain = Start(WriteHeader(NewHeader()))
         Dim KeyPress As MethodInfo = GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic)
-        Dim Letter As New KeyPressEventArgs("a"c), Digit As New KeyPressEventArgs("7"c)
+        Dim Letter As New KeyPressEventArgs("a"c), Digit As New KeyPressEventArgs("7"c), Unknown As New KeyPressEventArgs("?"c)
         KeyPress.Invoke(Form.txtGreenAI, New Object() {Letter})
         KeyPress.Invoke(Form.txtGreenAI, New Object() {Digit})
+        KeyPress.Invoke(Form.txtGreenAI, New Object() {Unknown})
 
         Form.txtRedAI.Text = "300"
         Form.txtYellowAI.Text = ""
+        Form.txtGreenAI.Text = "?"
 
         Assert.True(Letter.Handled)
-        Assert.False(Digit.Handled)
+        Assert.False(Digit.Handled Or Unknown.Handled)
         Assert.Equal("255", Form.txtRedAI.Text)
         Assert.Equal("0", Form.txtYellowAI.Text)
+        Assert.Equal("0", Form.txtGreenAI.Text)
         Assert.Equal(255, CInt(Save(Form)(&H59)))
     End Sub
 
