@@ -372,7 +372,7 @@ Public Class frmMain
     ''' </summary>
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenToolStripMenuItem.Click
         Dim OpenFile As New OpenFileDialog
-        OpenFile.InitialDirectory = "C:\Program Files\Bullfrog\Populous\Levels\"
+        OpenFile.InitialDirectory = POP_DIR
         OpenFile.Filter = "Populous Header Files (levl2*.hdr)|levl2*.hdr|Populous Header Files (*.hdr)|*.hdr"
         If OpenFile.ShowDialog = Windows.Forms.DialogResult.OK Then
             SpellEditor.OpenHeader(OpenFile.FileName)
@@ -389,7 +389,7 @@ Public Class frmMain
         ' also opens the dialog.
         If sender.Equals(SaveAsToolStripMenuItem) Or SpellEditor.Header.Filename = Nothing Then
             Dim SaveFile As New SaveFileDialog
-            SaveFile.InitialDirectory = "C:\Program Files\Bullfrog\Populous\Levels\"
+            SaveFile.InitialDirectory = POP_DIR
             SaveFile.Filter = "Populous Header Files (levl2*.hdr)|levl2*.hdr|Populous Header Files (*.hdr)|*.hdr"
             If SpellEditor.Header.Filename = Nothing Then
                 ' A new dialog's FileName starts empty, so the suggested name is just "Untitled
