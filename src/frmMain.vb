@@ -133,7 +133,7 @@ Public Class frmMain
     End Sub
 
     'Ensures that the Cat. AI Textbox Values are Valid
-    Private Sub txtgreenAI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGreenAI.TextChanged
+    Private Sub txtGreenAI_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtGreenAI.TextChanged
         If txtGreenAI.Text = "" Then txtGreenAI.Text = 0
 
         Dim Value As Integer = Val(txtGreenAI.Text)
