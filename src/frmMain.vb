@@ -171,7 +171,7 @@ Public Class frmMain
                 imgLandscape.Image = My.Resources.l8
             Case "9"
                 imgLandscape.Image = My.Resources.l9
-            Case Is = "A"
+            Case "A"
                 imgLandscape.Image = My.Resources.la
             Case "B"
                 imgLandscape.Image = My.Resources.lb
