@@ -311,8 +311,7 @@ Public Class frmMain
     ''' passes "A" to SetLandscape.
     ''' </summary>
     Private Sub cmbLandscape_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLandscape.SelectedIndexChanged
-        Dim Current As String = cmbLandscape.Text.Substring(cmbLandscape.Text.Length - 1, 1)
-        SetLandscape(Current)
+        SetLandscape(cmbLandscape.Text.Substring(cmbLandscape.Text.Length - 1, 1))
     End Sub
 
     ''' <summary>
@@ -320,8 +319,7 @@ Public Class frmMain
     ''' to SetObjectBank.
     ''' </summary>
     Private Sub cmbObjectBank_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbObjectBank.SelectedIndexChanged
-        Dim Current As String = cmbObjectBank.Text.Substring(cmbObjectBank.Text.Length - 1, 1)
-        SetObjectBank(Current)
+        SetObjectBank(cmbObjectBank.Text.Substring(cmbObjectBank.Text.Length - 1, 1))
     End Sub
 
     ''' <summary>
