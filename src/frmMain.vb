@@ -390,9 +390,7 @@ Public Class frmMain
             SaveFile.InitialDirectory = POP_DIR
             SaveFile.Filter = "Populous Header Files (levl2*.hdr)|levl2*.hdr|Populous Header Files (*.hdr)|*.hdr"
             If SpellEditor.Header.Filename = Nothing Then
-                ' A new dialog's FileName starts empty, so the suggested name is just "Untitled
-                ' Header".
-                SaveFile.FileName = SaveFile.FileName & "Untitled Header"
+                SaveFile.FileName = "Untitled Header"
             Else
                 SaveFile.FileName = SpellEditor.Header.Filename
             End If
