@@ -59,7 +59,7 @@ Partial Class frmMain
         Me.chkYG = New System.Windows.Forms.CheckBox
         Me.chkRG = New System.Windows.Forms.CheckBox
         Me.chkBG = New System.Windows.Forms.CheckBox
-        Me.lblBB2 = New System.Windows.Forms.Label
+        Me.lblB2 = New System.Windows.Forms.Label
         Me.chkYY = New System.Windows.Forms.CheckBox
         Me.chkYR = New System.Windows.Forms.CheckBox
         Me.chkRY = New System.Windows.Forms.CheckBox
@@ -461,7 +461,7 @@ Partial Class frmMain
         Me.grpAllies.Controls.Add(Me.chkYG)
         Me.grpAllies.Controls.Add(Me.chkRG)
         Me.grpAllies.Controls.Add(Me.chkBG)
-        Me.grpAllies.Controls.Add(Me.lblBB2)
+        Me.grpAllies.Controls.Add(Me.lblB2)
         Me.grpAllies.Controls.Add(Me.chkYY)
         Me.grpAllies.Controls.Add(Me.chkYR)
         Me.grpAllies.Controls.Add(Me.chkRY)
@@ -551,16 +551,16 @@ Partial Class frmMain
         Me.chkBG.TabIndex = 17
         Me.chkBG.UseVisualStyleBackColor = True
         '
-        'lblBB2
+        'lblB2
         '
-        Me.lblBB2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblBB2.ForeColor = System.Drawing.Color.Blue
-        Me.lblBB2.Location = New System.Drawing.Point(24, 16)
-        Me.lblBB2.Name = "lblBB2"
-        Me.lblBB2.Size = New System.Drawing.Size(18, 18)
-        Me.lblBB2.TabIndex = 16
-        Me.lblBB2.Text = "B"
-        Me.lblBB2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.lblB2.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblB2.ForeColor = System.Drawing.Color.Blue
+        Me.lblB2.Location = New System.Drawing.Point(24, 16)
+        Me.lblB2.Name = "lblB2"
+        Me.lblB2.Size = New System.Drawing.Size(18, 18)
+        Me.lblB2.TabIndex = 16
+        Me.lblB2.Text = "B"
+        Me.lblB2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'chkYY
         '
@@ -1271,7 +1271,7 @@ Partial Class frmMain
     Friend WithEvents chkYG As System.Windows.Forms.CheckBox
     Friend WithEvents chkRG As System.Windows.Forms.CheckBox
     Friend WithEvents chkBG As System.Windows.Forms.CheckBox
-    Friend WithEvents lblBB2 As System.Windows.Forms.Label
+    Friend WithEvents lblB2 As System.Windows.Forms.Label
     Friend WithEvents chkYY As System.Windows.Forms.CheckBox
     Friend WithEvents chkYR As System.Windows.Forms.CheckBox
     Friend WithEvents chkRY As System.Windows.Forms.CheckBox
