@@ -4,7 +4,7 @@ Option Explicit On
 
 Namespace My
 
-    'The Start: frmMain is the Main Form
+    'Starts the Program with frmMain as its Main Form
     Partial Friend Class MyApplication
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
